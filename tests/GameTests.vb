@@ -4,11 +4,11 @@
 ''' </summary>
 Public Class GameTests
 
-    Private Shared Function Find(Of T As Control)(form As Form, name As String) As T
+    Private Shared Function Find(Of T As Control)(ByVal form As Form, ByVal name As String) As T
         Return DirectCast(form.Controls.Find(name, False).Single(), T)
     End Function
 
-    Private Shared Function Totals(form As Form) As Integer()
+    Private Shared Function Totals(ByVal form As Form) As Integer()
         Return {CInt(Find(Of Label)(form, "lblPlayerScore").Text),
                 CInt(Find(Of Label)(form, "lblComputerScore").Text),
                 CInt(Find(Of Label)(form, "lblDrawScore").Text)}
